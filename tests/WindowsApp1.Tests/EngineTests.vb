@@ -1,6 +1,6 @@
 ' Compute through the built engine stand-in in a/ of a fresh working folder.
 Public Class EngineTests
-    Private dir As String = WorkDir(True)
+    Private dir As String = WorkDir()
 
     Private Function InputLine(n As Integer) As String()
         Return Tokens(IO.File.ReadAllLines(IO.Path.Combine(dir, "a", "input.txt"))(n))

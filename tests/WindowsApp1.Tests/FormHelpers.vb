@@ -20,13 +20,11 @@ Module FormHelpers
         list.SetItemChecked(index, True)
     End Sub
 
-    ' A fresh current folder with a/ in it, holding the built engine when asked.
-    Function WorkDir(withEngine As Boolean) As String
+    ' A fresh current folder whose a/ holds the built engine.
+    Function WorkDir() As String
         Dim dir As String = IO.Path.Combine(IO.Path.GetTempPath(), IO.Path.GetRandomFileName())
         IO.Directory.CreateDirectory(IO.Path.Combine(dir, "a"))
-        If withEngine Then
-            IO.File.Copy(IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "GSDSURV01.exe"), IO.Path.Combine(dir, "a", "GSDSURV01.exe"))
-        End If
+        IO.File.Copy(IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "GSDSURV01.exe"), IO.Path.Combine(dir, "a", "GSDSURV01.exe"))
         Environment.CurrentDirectory = dir
         Return dir
     End Function

@@ -43,7 +43,7 @@ Public Class FormTests
 
     <Fact>
     Sub IncompleteInputsShowTheErrorAndRunNothing()
-        Dim dir As String = WorkDir(True)
+        Dim dir As String = WorkDir()
         ' 0 copula, 1 composing choice, 2 problem type, 3 spending function with an interim
         For unset As Integer = 0 To 3
             Dim f As Form1 = NewForm()

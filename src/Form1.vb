@@ -69,6 +69,10 @@ Public Class Form1
         ' The count includes the final analysis. For example, NLOOK 2 gives 3 entries, read from
         ' the first three lines of the analysis-time box.
         nlook_count = Val(NLOOK_TextBox.Text) + 1
+        If (nlook_count >= 7 OrElse nlook_count > ANALTIME_TextBox.Lines.Length) Then 'not available, or a time line is missing
+            MessageBox.Show("Please complete all inputs", "エラー", MessageBoxButtons.OK, MessageBoxIcon.Error)
+            Exit Sub
+        End If
         For analysis_addr = 0 To nlook_count - 1
             information_j(analysis_addr) = Val(ANALTIME_TextBox.Lines(analysis_addr))
             ' Times are joined with single spaces. For example, lines "18" and "36" give "18 36 ".

@@ -44,13 +44,21 @@ Public Class FormTests
     <Fact>
     Sub IncompleteInputsShowTheErrorAndRunNothing()
         Dim dir As String = WorkDir()
-        ' 0 copula, 1 composing choice, 2 problem type, 3 spending function with an interim
-        For unset As Integer = 0 To 3
+        ' 0 copula, 1 composing choice, 2 problem type, 3 spending function with an interim,
+        ' 4 six interims ("Too much") with a time on each line, 5 a missing interim time line
+        For unset As Integer = 0 To 5
             Dim f As Form1 = NewForm()
             If unset <> 0 Then Pick(f.COPLA_CheckedList, 0)
             If unset <> 1 Then f.COMPSIT1_RadioButton.Checked = True
             If unset <> 2 Then f.RBPowerCal.Checked = True
             If unset = 3 Then f.NLOOK_TextBox.Text = "1"
+            If unset = 4 Then
+                f.NLOOK_TextBox.Text = "6"
+                f.ANALTIME_TextBox.Lines = {"6", "12", "18", "24", "30", "33", "36"}
+            ElseIf unset = 5 Then
+                f.NLOOK_TextBox.Text = "2"
+                f.ANALTIME_TextBox.Lines = {"12", "36"}
+            End If
             f.GivenSampleSize_TextBox.Text = "300"
             Assert.Equal({"エラー"}, Compute(f))
             Assert.False(IO.File.Exists(IO.Path.Combine(dir, "a", "input.txt")))

@@ -260,11 +260,11 @@ Public Class Form1
     ''' Changing this label triggers Label22_TextChanged, which keeps the last analysis time equal
     ''' to TA+TF. For example, TA 0 and TF 36 show 36.
     ''' </summary>
-    Private Sub TextBox10_TextChanged(sender As Object, e As EventArgs) Handles TF_TextBox.TextChanged
+    Private Sub TF_TextBox_TextChanged(sender As Object, e As EventArgs) Handles TF_TextBox.TextChanged
         Label22.Text = Val(TA_TextBox.Text) + Val(TF_TextBox.Text)
     End Sub
 
-    Private Sub TextBox9_TextChanged(sender As Object, e As EventArgs) Handles TA_TextBox.TextChanged
+    Private Sub TA_TextBox_TextChanged(sender As Object, e As EventArgs) Handles TA_TextBox.TextChanged
         Label22.Text = Val(TA_TextBox.Text) + Val(TF_TextBox.Text)
     End Sub
     ''' <summary>
@@ -278,7 +278,7 @@ Public Class Form1
     ''' TA+TF last. For example, NLOOK 2 gives "1st Anal.", "2nd Anal." and "final Anal.", and a
     ''' time box of two empty lines followed by "36".
     ''' </summary>
-    Private Sub TextBox5_TextChanged(sender As Object, e As EventArgs) Handles NLOOK_TextBox.TextChanged
+    Private Sub NLOOK_TextBox_TextChanged(sender As Object, e As EventArgs) Handles NLOOK_TextBox.TextChanged
         Dim KK As Integer
         IntriumCnt = Val(NLOOK_TextBox.Text) + 1
         ' Seven or more analyses are not offered, so only the final time is kept.

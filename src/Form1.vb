@@ -25,10 +25,7 @@ Public Class Form1
         ElseIf (COPLA_CheckedList.SelectedIndex = 1) Then
             COPLA = 2
         Else
-            Dim ExitDialogResult As DialogResult
-            Dim tmpstr As String = "Please complete all inputs"
-            ExitDialogResult = _
-                 MessageBox.Show(tmpstr, "エラー", MessageBoxButtons.OK, MessageBoxIcon.Error)
+            MessageBox.Show("Please complete all inputs", "エラー", MessageBoxButtons.OK, MessageBoxIcon.Error)
             Exit Sub
         End If
 
@@ -37,10 +34,7 @@ Public Class Form1
         ElseIf (COMPSIT2_RadioButton.Checked = True) Then
             COMPSIT = 2
         Else
-            Dim ExitDialogResult As DialogResult
-            Dim tmpstr As String = "Please complete all inputs"
-            ExitDialogResult = _
-                 MessageBox.Show(tmpstr, "エラー", MessageBoxButtons.OK, MessageBoxIcon.Error)
+            MessageBox.Show("Please complete all inputs", "エラー", MessageBoxButtons.OK, MessageBoxIcon.Error)
             Exit Sub
         End If
 
@@ -90,10 +84,7 @@ Public Class Form1
             ' interim analyses. In that case it uses the same code as O'Brien-Fleming.
             IntriumCnt = Val(NLOOK_TextBox.Text) + 1
             If (IntriumCnt > 1) Then
-                Dim ExitDialogResult As DialogResult
-                Dim tmpstr As String = "Please complete all inputs"
-                ExitDialogResult = _
-                     MessageBox.Show(tmpstr, "エラー", MessageBoxButtons.OK, MessageBoxIcon.Error)
+                MessageBox.Show("Please complete all inputs", "エラー", MessageBoxButtons.OK, MessageBoxIcon.Error)
                 Exit Sub
             End If
             If (IntriumCnt <= 1) Then
@@ -109,10 +100,7 @@ Public Class Form1
         Else
             IntriumCnt = Val(NLOOK_TextBox.Text) + 1
             If (IntriumCnt > 1) Then
-                Dim ExitDialogResult As DialogResult
-                Dim tmpstr As String = "Please complete all inputs"
-                ExitDialogResult = _
-                     MessageBox.Show(tmpstr, "エラー", MessageBoxButtons.OK, MessageBoxIcon.Error)
+                MessageBox.Show("Please complete all inputs", "エラー", MessageBoxButtons.OK, MessageBoxIcon.Error)
                 Exit Sub
             End If
             If (IntriumCnt <= 1) Then
@@ -134,10 +122,7 @@ Public Class Form1
             POWER = Val(POWER_TextBox.Text)
             NCEN = 0
         Else
-            Dim ExitDialogResult As DialogResult
-            Dim tmpstr As String = "Please complete all inputs"
-            ExitDialogResult = _
-                 MessageBox.Show(tmpstr, "エラー", MessageBoxButtons.OK, MessageBoxIcon.Error)
+            MessageBox.Show("Please complete all inputs", "エラー", MessageBoxButtons.OK, MessageBoxIcon.Error)
             Exit Sub
         End If
 
